@@ -1,0 +1,4 @@
+Namespace Util
+Public Class TaskHelper
+End Class
+End Namespace
