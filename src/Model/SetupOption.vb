@@ -1,0 +1,7 @@
+Namespace Model
+''' <summary>
+''' Held in MainWindow._currentSetup_Option.
+''' </summary>
+Public Class SetupOption
+End Class
+End Namespace
