@@ -8,6 +8,14 @@ Class App
     Public Shared SetupType As SetupType
 
 #Region "Startup"
+    <STAThread>
+    Public Shared Sub Main()
+        Dim app As New App()
+        Dim window As New MainWindow()
+        AddHandler window.Closing, AddressOf app.BaseWindow_Closing
+        app.Run(window)
+    End Sub
+
     ''' <summary>
     ''' Only Yes or OK lets the close go ahead. No, Cancel or a dismissed box keeps the window open.
     ''' </summary>

@@ -51,4 +51,13 @@ Partial Class MainWindow
     
     Friend WithEvents RotateCircle As System.Windows.Media.RotateTransform
     
+    Private Sub InitializeComponent()
+        lbl_Percent = New System.Windows.Controls.TextBlock()
+        lstVersions = New System.Windows.Controls.ListBox()
+        Dim panel As New System.Windows.Controls.StackPanel()
+        panel.Children.Add(lbl_Percent)
+        panel.Children.Add(lstVersions)
+        Me.Content = panel
+    End Sub
+    
 End Class
