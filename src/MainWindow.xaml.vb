@@ -40,6 +40,10 @@ Public Class MainWindow
         GetType(Double),
         GetType(MainWindow),
         New PropertyMetadata(0.0, AddressOf OnProgressValueChanged_Static))
+
+    Private Shared Sub OnProgressValueChanged_Static(d As DependencyObject, e As DependencyPropertyChangedEventArgs)
+        CType(d, MainWindow).lbl_Percent.Text = Math.Round(CDbl(e.NewValue)).ToString() & "%"
+    End Sub
 #End Region
 
 #Region "Private Fields"
