@@ -22,21 +22,20 @@ Public Class PercentValueConverter
     End Function
 
     Private Function FormatPercent(value As Double, dbTarget As Double) As Double
-        Return ValueDeterminePercent(CType(value / 100D, Double), CType(dbTarget / 100D, Double))
+        Return ValueDeterminePercent(value / 100, dbTarget / 100)
     End Function
 
     ''' <summary>
     ''' CType rounds half to even: 250 with 50.0 gives 1.25, which becomes 1.
     ''' </summary>
     Private Function FormatPercent(value As Integer, dbTarget As Double) As Integer
-        Dim withValue As Double = ValueDeterminePercent(CType(value / 100D, Double), CType(dbTarget / 100D, Double))
-        Return CType(withValue, Integer)
+        Return CType(ValueDeterminePercent(value / 100, dbTarget / 100), Integer)
     End Function
 
     Private Function ValueDeterminePercent(iValue As Double, dbTarget As Double) As Double
         ' The fraction is clamped to 0..1, so parameters over 100 act as 100 and negative ones
         ' give 0.
-        Return iValue * Math.Max(Math.Min(dbTarget, 1D), 0D)
+        Return iValue * Math.Max(Math.Min(dbTarget, 1.0), 0.0)
     End Function
 
     ''' <summary>
