@@ -18,7 +18,7 @@ Public Class PercentValueConverter
             Return FormatPercent(CType(value, Double), parameter)
         End If
 
-        Throw (New InvalidOperationException("PercentValueConverter can only be used with an Integer value and a Double parameter"))
+        Throw New InvalidOperationException("PercentValueConverter can only be used with an Integer value and a Double parameter")
     End Function
 
     Private Function FormatPercent(value As Double, dbTarget As Double) As Double
@@ -42,7 +42,7 @@ Public Class PercentValueConverter
     ''' One-way only.
     ''' </summary>
     Public Function ConvertBack(value As Object, targetType As System.Type, parameter As Object, culture As System.Globalization.CultureInfo) As Object Implements System.Windows.Data.IValueConverter.ConvertBack
-        Throw (New InvalidOperationException())
+        Throw New InvalidOperationException()
     End Function
 
 End Class
